@@ -77,7 +77,7 @@ Public Class ExamTests
         Dim target = Path.Combine(folder, "sinav.rtf")
         File.WriteAllText(target, "eski sınav")
 
-        ClickAnswering(DirectCast(Box(form, "Button1"), Button), SaveAs(target), Confirm)
+        ClickAnswering(DirectCast(Box(form, "Button1"), Button), TypeAndPress(target, "Save"), Confirm)
 
         Assert.StartsWith("{\rtf", File.ReadAllText(target))
         Using saved As New RichTextBox
@@ -96,11 +96,11 @@ Public Class ExamTests
         Fill(form, choices)
         Dim kaydet = DirectCast(Box(form, "Button1"), Button)
 
-        ClickAnswering(kaydet, CancelAfterTyping(Path.Combine(folder, "iptal.rtf")))
+        ClickAnswering(kaydet, TypeAndPress(Path.Combine(folder, "iptal.rtf"), "Cancel"))
         Assert.Empty(Directory.GetFileSystemEntries(folder))
 
         Dim shown As New List(Of String)
-        ClickAnswering(kaydet, SaveAs(Path.Combine(folder, New String("x"c, 300) & ".rtf")), ReadMessage(shown))
+        ClickAnswering(kaydet, TypeAndPress(Path.Combine(folder, New String("x"c, 300) & ".rtf"), "Save"), ReadMessage(shown))
         Assert.Contains(shown, Function(text) text IsNot Nothing AndAlso text.StartsWith("Kaydetme Hatası - Tekrar Denemek Sorunu Çözebilir = "))
         Assert.Empty(Directory.GetFileSystemEntries(folder))
     End Sub

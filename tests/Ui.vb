@@ -35,23 +35,11 @@ Module Ui
         Assert.Empty(pending)
     End Sub
 
-    Function ButtonOf(dialog As Form, text As String) As Button
-        Return dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = text)
-    End Function
-
-    ''' <summary>Types the path into the save dialog's file name box and presses Save.</summary>
-    Function SaveAs(path As String) As Action(Of Form)
+    ''' <summary>Types the path into the save dialog's file name box, then presses the button.</summary>
+    Function TypeAndPress(path As String, button As String) As Action(Of Form)
         Return Sub(dialog)
                    dialog.ActiveControl.Text = path
-                   ButtonOf(dialog, "Save").PerformClick()
-               End Sub
-    End Function
-
-    ''' <summary>Types the path into the save dialog, then presses Cancel.</summary>
-    Function CancelAfterTyping(path As String) As Action(Of Form)
-        Return Sub(dialog)
-                   dialog.ActiveControl.Text = path
-                   ButtonOf(dialog, "Cancel").PerformClick()
+                   dialog.Controls.OfType(Of Button).Single(Function(b) b.Text = button).PerformClick()
                End Sub
     End Function
 
