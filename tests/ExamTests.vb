@@ -5,6 +5,9 @@
 Public Class ExamTests
     Implements IDisposable
 
+    ''' <summary>Each builder's button on the main window, and how many choices it has.</summary>
+    Public Shared ReadOnly Builders As New TheoryData(Of Integer, Integer) From {{1, 3}, {2, 4}, {3, 5}}
+
     ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     Public Sub New()
@@ -53,9 +56,7 @@ Public Class ExamTests
     End Sub
 
     <Theory>
-    <InlineData(1, 3)>
-    <InlineData(2, 4)>
-    <InlineData(3, 5)>
+    <MemberData(NameOf(Builders))>
     Public Sub Preview_ShowsTheFilledExam(builder As Integer, choices As Integer)
         Dim form = Open(builder)
         Dim expected = Fill(form, choices)
@@ -68,9 +69,7 @@ Public Class ExamTests
     End Sub
 
     <Theory>
-    <InlineData(1, 3)>
-    <InlineData(2, 4)>
-    <InlineData(3, 5)>
+    <MemberData(NameOf(Builders))>
     Public Sub Save_WritesTheExamAsRichText_ReplacingAnOldFile(builder As Integer, choices As Integer)
         Dim form = Open(builder)
         Dim expected = Fill(form, choices)
@@ -88,9 +87,7 @@ Public Class ExamTests
     End Sub
 
     <Theory>
-    <InlineData(1, 3)>
-    <InlineData(2, 4)>
-    <InlineData(3, 5)>
+    <MemberData(NameOf(Builders))>
     Public Sub Save_CancelWritesNothing_AndAFailedSaveShowsItsMessage(builder As Integer, choices As Integer)
         Dim form = Open(builder)
         Fill(form, choices)
