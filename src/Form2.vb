@@ -148,21 +148,23 @@ Public Class Form2
         Form5.Show()
         Form5.Hide()
         Try
-            Dim savefile As New SaveFileDialog
-            savefile.Title = "Sınavkopter - Kaydet"
-            ' Every filter choice is written as rich text; picking .doc or .docx only sets the
-            ' extension.
-            savefile.Filter = "Microsoft Word 2003 (*.doc)|*.doc|Microsoft Word 2007 ve Üstü (*.docx)|*.docx|Zengin Metin Belgesi (*.rtf)|*.rtf"
-            If savefile.ShowDialog = DialogResult.OK Then
-                ' An existing file is deleted before saving. Any error from the dialog, the delete
-                ' or the save ends in the message below, and nothing is retried.
-                If System.IO.File.Exists(savefile.FileName) Then
-                    System.IO.File.Delete(savefile.FileName)
-                    Form5.RichTextBox1.SaveFile(savefile.FileName, RichTextBoxStreamType.RichText)
-                Else
-                    Form5.RichTextBox1.SaveFile(savefile.FileName, RichTextBoxStreamType.RichText)
+            Using savefile As New SaveFileDialog
+                savefile.Title = "Sınavkopter - Kaydet"
+                ' Every filter choice is written as rich text; picking .doc or .docx only sets the
+                ' extension.
+                savefile.Filter = "Microsoft Word 2003 (*.doc)|*.doc|Microsoft Word 2007 ve Üstü (*.docx)|*.docx|Zengin Metin Belgesi (*.rtf)|*.rtf"
+                If savefile.ShowDialog = DialogResult.OK Then
+                    ' An existing file is replaced only once the new one is written beside it. Any
+                    ' error from the dialog or the save ends in the message below, and nothing is
+                    ' retried.
+                    If System.IO.File.Exists(savefile.FileName) Then
+                        Form5.RichTextBox1.SaveFile(savefile.FileName & ".tmp", RichTextBoxStreamType.RichText)
+                        System.IO.File.Replace(savefile.FileName & ".tmp", savefile.FileName, Nothing)
+                    Else
+                        Form5.RichTextBox1.SaveFile(savefile.FileName, RichTextBoxStreamType.RichText)
+                    End If
                 End If
-            End If
+            End Using
         Catch ex As System.Exception
             MsgBox("Kaydetme Hatası - Tekrar Denemek Sorunu Çözebilir = " & ex.Message)
         End Try

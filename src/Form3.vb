@@ -169,27 +169,28 @@ Public Class Form3
         'Bölüm 2 Kayıt İşlemleri
 
         Try
-            Dim kaydet As New SaveFileDialog 'Kaydet
-            kaydet.Title = "Sınavkopter - Kaydet"
-            kaydet.Filter = "Microsoft Word 2003 (*.doc)|*.doc|Microsoft Word 2007 ve Üstü (*.docx)|*.docx|Zengin Metin Belgesi (*.rtf)|*.rtf"
-            ' Cancel skips saving with no message.
-            If kaydet.ShowDialog = DialogResult.OK Then
-                If IO.File.Exists(kaydet.FileName) Then
+            Using kaydet As New SaveFileDialog 'Kaydet
+                kaydet.Title = "Sınavkopter - Kaydet"
+                kaydet.Filter = "Microsoft Word 2003 (*.doc)|*.doc|Microsoft Word 2007 ve Üstü (*.docx)|*.docx|Zengin Metin Belgesi (*.rtf)|*.rtf"
+                ' Cancel skips saving with no message.
+                If kaydet.ShowDialog = DialogResult.OK Then
+                    If IO.File.Exists(kaydet.FileName) Then
 
-                    ' The old file is deleted before writing, so a failing SaveFile leaves nothing
-                    ' at that path.
-                    IO.File.Delete(kaydet.FileName)
-                    ' RichText is written whatever extension the filter picks, so .doc and .docx
-                    ' files hold RTF.
-                    Form5.RichTextBox1.SaveFile(
-                        kaydet.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
-                Else
+                        ' The new file is written beside the old one and then takes its place, so a
+                        ' failing SaveFile leaves the old file as it was.
+                        ' RichText is written whatever extension the filter picks, so .doc and .docx
+                        ' files hold RTF.
+                        Form5.RichTextBox1.SaveFile(
+                            kaydet.FileName & ".tmp", System.Windows.Forms.RichTextBoxStreamType.RichText)
+                        IO.File.Replace(kaydet.FileName & ".tmp", kaydet.FileName, Nothing)
+                    Else
 
-                    Form5.RichTextBox1.SaveFile(
-                        kaydet.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
+                        Form5.RichTextBox1.SaveFile(
+                            kaydet.FileName, System.Windows.Forms.RichTextBoxStreamType.RichText)
+                    End If
+
                 End If
-
-            End If
+            End Using
 
         Catch ex As Exception
             MsgBox("Kaydetme Hatası - Tekrar Denemek Sorunu Çözebilir = " & ex.Message)

@@ -189,27 +189,28 @@ Partial Public Class Form4
         ' Only the dialog and the file writing are inside this Try. Errors from filling the
         ' template above are not caught here.
         Try
-            Dim kayitkutusu As New SaveFileDialog
-            kayitkutusu.Title = "Sınavkopter - Kaydet"
-            ' Whatever type is chosen, the file is written as RTF and only the extension differs.
-            kayitkutusu.Filter = "Microsoft Word 2003 (*.doc)|*.doc|Microsoft Word 2007 ve Üstü (*.docx)|*.docx|Zengin Metin Belgesi (*.rtf)|*.rtf"
+            Using kayitkutusu As New SaveFileDialog
+                kayitkutusu.Title = "Sınavkopter - Kaydet"
+                ' Whatever type is chosen, the file is written as RTF and only the extension differs.
+                kayitkutusu.Filter = "Microsoft Word 2003 (*.doc)|*.doc|Microsoft Word 2007 ve Üstü (*.docx)|*.docx|Zengin Metin Belgesi (*.rtf)|*.rtf"
 
-            ' On cancel nothing is written, but the hidden preview already holds the new text.
-            If kayitkutusu.ShowDialog = Windows.Forms.DialogResult.OK Then
+                ' On cancel nothing is written, but the hidden preview already holds the new text.
+                If kayitkutusu.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                If IO.File.Exists(kayitkutusu.FileName) Then
+                    If IO.File.Exists(kayitkutusu.FileName) Then
 
-                    ' An existing file is removed before writing, so if the save then fails the
-                    ' old file is already gone.
-                    IO.File.Delete(kayitkutusu.FileName)
-                    Form5.RichTextBox1.SaveFile(kayitkutusu.FileName, RichTextBoxStreamType.RichText)
-                Else
-                    Form5.RichTextBox1.SaveFile(kayitkutusu.FileName, RichTextBoxStreamType.RichText)
+                        ' An existing file is replaced only after the new one is written beside it,
+                        ' so if the save fails the old file stays.
+                        Form5.RichTextBox1.SaveFile(kayitkutusu.FileName & ".tmp", RichTextBoxStreamType.RichText)
+                        IO.File.Replace(kayitkutusu.FileName & ".tmp", kayitkutusu.FileName, Nothing)
+                    Else
+                        Form5.RichTextBox1.SaveFile(kayitkutusu.FileName, RichTextBoxStreamType.RichText)
 
+                    End If
                 End If
-            End If
+            End Using
         Catch ex As Exception
-            ' Any failure from the dialog, the delete or the write ends up here, with the
+            ' Any failure from the dialog, the replace or the write ends up here, with the
             ' exception message shown.
             MsgBox("Kaydetme Hatası - Tekrar Denemek Sorunu Çözebilir = " + ex.Message)
         End Try
