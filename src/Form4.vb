@@ -198,7 +198,7 @@ Partial Class Form4
     ''' their prefixes. A Nothing key leaves the bare "'a", which hits every A marker. A Nothing b
     ''' prints only "A) ".
     ''' </summary>
-    Public Sub a(ByVal a As [String], ByVal b As [String])
+    Public Sub a(ByVal a As String, ByVal b As String)
         test = test.Replace("'a" & a, "A) " & b)
 
     End Sub
@@ -206,22 +206,22 @@ Partial Class Form4
     ''' Same rules as a, for "'b" markers. Inserted answer text is not protected: if b contains
     ''' another marker, a later call replaces that too.
     ''' </summary>
-    Public Sub b(ByVal a As [String], ByVal b As [String])
+    Public Sub b(ByVal a As String, ByVal b As String)
         test = test.Replace("'b" & a, "B) " & b)
 
     End Sub
-    Public Sub c(ByVal a As [String], ByVal b As [String])
+    Public Sub c(ByVal a As String, ByVal b As String)
         test = test.Replace("'c" & a, "C) " & b)
 
     End Sub
-    Public Sub d(ByVal a As [String], ByVal b As [String])
+    Public Sub d(ByVal a As String, ByVal b As String)
         test = test.Replace("'d" & a, "D) " & b)
 
     End Sub
     ''' <summary>
     ''' Handles "'e" markers, not "'f", even though the sub is named f.
     ''' </summary>
-    Public Sub f(ByVal a As [String], ByVal b As [String])
+    Public Sub f(ByVal a As String, ByVal b As String)
         test = test.Replace("'e" & a, "E) " & b)
 
     End Sub
@@ -230,23 +230,23 @@ Partial Class Form4
     ''' The x, y, z, o and k markers form the shuffled set: z prints A, y prints B, x prints C, o
     ''' prints D and k prints E. The matching rules of a apply here too.
     ''' </summary>
-    Public Sub x(ByVal a As [String], ByVal b As [String])
+    Public Sub x(ByVal a As String, ByVal b As String)
         test = test.Replace("'x" & a, "C) " & b)
 
     End Sub
-    Public Sub y(ByVal a As [String], ByVal b As [String])
+    Public Sub y(ByVal a As String, ByVal b As String)
         test = test.Replace("'y" & a, "B) " & b)
 
     End Sub
-    Public Sub z(ByVal a As [String], ByVal b As [String])
+    Public Sub z(ByVal a As String, ByVal b As String)
         test = test.Replace("'z" & a, "A) " & b)
 
     End Sub
-    Public Sub o(ByVal a As [String], ByVal b As [String])
+    Public Sub o(ByVal a As String, ByVal b As String)
         test = test.Replace("'o" & a, "D) " & b)
 
     End Sub
-    Public Sub k(ByVal a As [String], ByVal b As [String])
+    Public Sub k(ByVal a As String, ByVal b As String)
         test = test.Replace("'k" & a, "E) " & b)
 
     End Sub
