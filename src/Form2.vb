@@ -10,27 +10,27 @@ Public Class Form2
     ''' <summary>
     ''' Fills a choice token for questions 1-9: a(3, "x") turns "'a3" into "A) x".
     ''' </summary>
-    Sub a(ByVal a As String, ByVal b As String)
-        test = test.Replace("'a" & a, "A) " & b)
+    Sub a(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'a" & soru, "A) " & cevap)
     End Sub
-    Sub b(ByVal a As String, ByVal b As String)
-        test = test.Replace("'b" & a, "B) " & b)
+    Sub b(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'b" & soru, "B) " & cevap)
     End Sub
-    Sub c(ByVal a As String, ByVal b As String)
-        test = test.Replace("'c" & a, "C) " & b)
+    Sub c(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'c" & soru, "C) " & cevap)
     End Sub
     ''' <summary>
     ''' Tokens for questions 10-20 use x, y and z instead of a, b and c, so "'a1" never matches the
     ''' start of a two-digit token. z writes "A)", y writes "B)" and x writes "C)".
     ''' </summary>
-    Sub x(ByVal a As String, ByVal b As String)
-        test = test.Replace("'x" & a, "C) " & b)
+    Sub x(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'x" & soru, "C) " & cevap)
     End Sub
-    Sub y(ByVal a As String, ByVal b As String)
-        test = test.Replace("'y" & a, "B) " & b)
+    Sub y(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'y" & soru, "B) " & cevap)
     End Sub
-    Sub z(ByVal a As String, ByVal b As String)
-        test = test.Replace("'z" & a, "A) " & b)
+    Sub z(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'z" & soru, "A) " & cevap)
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Reload the template so a second click finds the tokens again instead of keeping the

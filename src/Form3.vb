@@ -5,36 +5,36 @@ Public Class Form3
     ''' Replaces every "'a" plus number with the A label and text. The Integer argument becomes its
     ''' digits, so a(3, "Paris") turns "'a3" into "A) Paris", and an empty box leaves just "A) ".
     ''' </summary>
-    Sub a(ByVal a As String, ByVal b As String) 'A Değiştirmeleri
-        test = test.Replace("'a" & a, "A) " & b)
+    Sub a(ByVal soru As String, ByVal cevap As String) 'A Değiştirmeleri
+        test = test.Replace("'a" & soru, "A) " & cevap)
     End Sub
-    Sub b(ByVal a As String, ByVal b As String) 'B Değiştirmeleri
-        test = test.Replace("'b" & a, "B) " & b)
+    Sub b(ByVal soru As String, ByVal cevap As String) 'B Değiştirmeleri
+        test = test.Replace("'b" & soru, "B) " & cevap)
     End Sub
-    Sub c(ByVal a As String, ByVal b As String) 'C Değiştirmeleri
-        test = test.Replace("'c" & a, "C) " & b)
+    Sub c(ByVal soru As String, ByVal cevap As String) 'C Değiştirmeleri
+        test = test.Replace("'c" & soru, "C) " & cevap)
     End Sub
-    Sub d(ByVal a As String, ByVal b As String) 'D Değiştirmeleri
-        test = test.Replace("'d" & a, "D) " & b)
+    Sub d(ByVal soru As String, ByVal cevap As String) 'D Değiştirmeleri
+        test = test.Replace("'d" & soru, "D) " & cevap)
     End Sub
 
     ''' <summary>
     ''' x writes the C label, y B, z A and o D. Only the marker letter differs from c, b, a and d.
     ''' </summary>
-    Sub x(ByVal a As String, ByVal b As String) 'C Değiştirmeleri
-        test = test.Replace("'x" & a, "C) " & b)
+    Sub x(ByVal soru As String, ByVal cevap As String) 'C Değiştirmeleri
+        test = test.Replace("'x" & soru, "C) " & cevap)
     End Sub
 
-    Sub y(ByVal a As String, ByVal b As String) 'B Değiştirmeleri
-        test = test.Replace("'y" & a, "B) " & b)
+    Sub y(ByVal soru As String, ByVal cevap As String) 'B Değiştirmeleri
+        test = test.Replace("'y" & soru, "B) " & cevap)
     End Sub
 
-    Sub z(ByVal a As String, ByVal b As String) 'A Değiştirmeleri
-        test = test.Replace("'z" & a, "A) " & b)
+    Sub z(ByVal soru As String, ByVal cevap As String) 'A Değiştirmeleri
+        test = test.Replace("'z" & soru, "A) " & cevap)
     End Sub
 
-    Sub o(ByVal a As String, ByVal b As String) 'D Değiştirmeleri
-        test = test.Replace("'o" & a, "D) " & b)
+    Sub o(ByVal soru As String, ByVal cevap As String) 'D Değiştirmeleri
+        test = test.Replace("'o" & soru, "D) " & cevap)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -192,37 +192,37 @@ Partial Class Form4
     ''' </summary>
     Dim test As String
     ''' <summary>
-    ''' Replaces every marker made of "'a" plus key a with "A) " and answer text b, so key 3 turns
-    ''' "'a3" into "A) " &amp; b. Matching is ordinal and case-sensitive. Key "1" also matches the
-    ''' start of "'a12", leaving "A) " &amp; b &amp; "2", so callers must pass longer keys before
-    ''' their prefixes. A Nothing key leaves the bare "'a", which hits every A marker. A Nothing b
-    ''' prints only "A) ".
+    ''' Replaces every marker made of "'a" plus key soru with "A) " and answer text cevap, so key 3
+    ''' turns "'a3" into "A) " &amp; cevap. Matching is ordinal and case-sensitive. Key "1" also
+    ''' matches the start of "'a12", leaving "A) " &amp; cevap &amp; "2", so callers must pass longer
+    ''' keys before their prefixes. A Nothing key leaves the bare "'a", which hits every A marker. A
+    ''' Nothing cevap prints only "A) ".
     ''' </summary>
-    Public Sub a(ByVal a As String, ByVal b As String)
-        test = test.Replace("'a" & a, "A) " & b)
+    Public Sub a(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'a" & soru, "A) " & cevap)
 
     End Sub
     ''' <summary>
-    ''' Same rules as a, for "'b" markers. Inserted answer text is not protected: if b contains
+    ''' Same rules as a, for "'b" markers. Inserted answer text is not protected: if cevap contains
     ''' another marker, a later call replaces that too.
     ''' </summary>
-    Public Sub b(ByVal a As String, ByVal b As String)
-        test = test.Replace("'b" & a, "B) " & b)
+    Public Sub b(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'b" & soru, "B) " & cevap)
 
     End Sub
-    Public Sub c(ByVal a As String, ByVal b As String)
-        test = test.Replace("'c" & a, "C) " & b)
+    Public Sub c(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'c" & soru, "C) " & cevap)
 
     End Sub
-    Public Sub d(ByVal a As String, ByVal b As String)
-        test = test.Replace("'d" & a, "D) " & b)
+    Public Sub d(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'d" & soru, "D) " & cevap)
 
     End Sub
     ''' <summary>
     ''' Handles "'e" markers, not "'f", even though the sub is named f.
     ''' </summary>
-    Public Sub f(ByVal a As String, ByVal b As String)
-        test = test.Replace("'e" & a, "E) " & b)
+    Public Sub f(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'e" & soru, "E) " & cevap)
 
     End Sub
 
@@ -230,24 +230,24 @@ Partial Class Form4
     ''' The x, y, z, o and k markers form the shuffled set: z prints A, y prints B, x prints C, o
     ''' prints D and k prints E. The matching rules of a apply here too.
     ''' </summary>
-    Public Sub x(ByVal a As String, ByVal b As String)
-        test = test.Replace("'x" & a, "C) " & b)
+    Public Sub x(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'x" & soru, "C) " & cevap)
 
     End Sub
-    Public Sub y(ByVal a As String, ByVal b As String)
-        test = test.Replace("'y" & a, "B) " & b)
+    Public Sub y(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'y" & soru, "B) " & cevap)
 
     End Sub
-    Public Sub z(ByVal a As String, ByVal b As String)
-        test = test.Replace("'z" & a, "A) " & b)
+    Public Sub z(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'z" & soru, "A) " & cevap)
 
     End Sub
-    Public Sub o(ByVal a As String, ByVal b As String)
-        test = test.Replace("'o" & a, "D) " & b)
+    Public Sub o(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'o" & soru, "D) " & cevap)
 
     End Sub
-    Public Sub k(ByVal a As String, ByVal b As String)
-        test = test.Replace("'k" & a, "E) " & b)
+    Public Sub k(ByVal soru As String, ByVal cevap As String)
+        test = test.Replace("'k" & soru, "E) " & cevap)
 
     End Sub
 End Class
